@@ -584,6 +584,7 @@ Partial Public Class WscTrainer
         Me.tab_ShipBoardList.Controls.Add(Me.lbl_SBJEndure)
         Me.tab_ShipBoardList.Controls.Add(Me.lbl_SBJTechnic1)
         Me.tab_ShipBoardList.Controls.Add(Me.lbl_SBJFormation)
+        Me.tab_ShipBoardList.Enabled = False
         Me.tab_ShipBoardList.Location = New System.Drawing.Point(4, 40)
         Me.tab_ShipBoardList.Name = "tab_ShipBoardList"
         Me.tab_ShipBoardList.Size = New System.Drawing.Size(507, 498)

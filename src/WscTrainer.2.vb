@@ -30,6 +30,7 @@ Partial Public Class WscTrainer
         Me.tab_EngineList.Controls.Add(Me.GroupBox_E3)
         Me.tab_EngineList.Controls.Add(Me.GroupBox_E2)
         Me.tab_EngineList.Controls.Add(Me.GroupBox_E1)
+        Me.tab_EngineList.Enabled = False
         Me.tab_EngineList.Location = New System.Drawing.Point(4, 40)
         Me.tab_EngineList.Name = "tab_EngineList"
         Me.tab_EngineList.Size = New System.Drawing.Size(507, 498)
@@ -304,6 +305,7 @@ Partial Public Class WscTrainer
         Me.tab_BackBridgeList.Controls.Add(Me.lbl_J4)
         Me.tab_BackBridgeList.Controls.Add(Me.lbl_J6)
         Me.tab_BackBridgeList.Controls.Add(Me.lbl_J5)
+        Me.tab_BackBridgeList.Enabled = False
         Me.tab_BackBridgeList.Location = New System.Drawing.Point(4, 40)
         Me.tab_BackBridgeList.Name = "tab_BackBridgeList"
         Me.tab_BackBridgeList.Size = New System.Drawing.Size(507, 498)

@@ -277,6 +277,7 @@ Partial Public Class WscTrainer
         Me.tab_WeaponList.Controls.Add(Me.lst_WeaponList)
         Me.tab_WeaponList.Controls.Add(Me.lst_WeaponListW2)
         Me.tab_WeaponList.Controls.Add(Me.lst_WeaponListW3)
+        Me.tab_WeaponList.Enabled = False
         Me.tab_WeaponList.Location = New System.Drawing.Point(4, 40)
         Me.tab_WeaponList.Name = "tab_WeaponList"
         Me.tab_WeaponList.Size = New System.Drawing.Size(507, 498)

@@ -619,11 +619,13 @@ Partial Public Class WscTrainer
         '
         'menu_Updata
         '
+        Me.menu_Updata.Enabled = False
         Me.menu_Updata.Index = 2
         Me.menu_Updata.Text = "刷新"
         '
         'menu_Unlock
         '
+        Me.menu_Unlock.Enabled = False
         Me.menu_Unlock.Index = 3
         Me.menu_Unlock.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.menu_Weapon, Me.menu_Engine, Me.menu_BBridge, Me.menu_ShipBoard, Me.menu_AssistSet})
         Me.menu_Unlock.Text = "解锁"
@@ -694,6 +696,7 @@ Partial Public Class WscTrainer
         Me.tab_PlayerInfo.Controls.Add(Me.lbl_GateStates)
         Me.tab_PlayerInfo.Controls.Add(Me.gb_BasicState)
         Me.tab_PlayerInfo.Controls.Add(Me.lbl_TipA01)
+        Me.tab_PlayerInfo.Enabled = False
         Me.tab_PlayerInfo.Location = New System.Drawing.Point(4, 40)
         Me.tab_PlayerInfo.Name = "tab_PlayerInfo"
         Me.tab_PlayerInfo.Size = New System.Drawing.Size(507, 498)

@@ -77,13 +77,14 @@ Module mod_EngineList
     End Sub
 
     ''' <summary>
-    ''' Writes a zero byte at +&amp;H2F in 174 consecutive entries, stepping by EngineLevelIndex. It
-    ''' leaves EngineSeek past that run, so EngineListSave needs a fresh EngineListLoad afterwards.
+    ''' Writes a zero byte at +&amp;H2F in each of the EngineNumber entries, stepping by
+    ''' EngineLevelIndex. It leaves EngineSeek past that run, so EngineListSave needs a fresh
+    ''' EngineListLoad afterwards.
     ''' </summary>
     Public Sub AllEngineSave()
         EngineSeek = 0
         OpenStreamOutput(EngineFileName)
-        For nLoop As Integer = 0 To &HAC
+        For nLoop As Integer = 0 To EngineNumber - 1
             FileStream.Seek(EngineSeek + &H2F, IO.SeekOrigin.Begin)
             FileOutput.Write(CByte(0))
             EngineSeek += EngineLevelIndex

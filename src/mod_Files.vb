@@ -326,4 +326,8 @@ Module mod_Files
         FileOutput.Close()
         FileStream.Close()
     End Sub
+
+    Public Sub CloseStream()
+        FileStream.Close()
+    End Sub
 End Module
