@@ -21,16 +21,16 @@ Partial Public Class WscTrainer
     End Sub
 
     Private WithEvents MainMenu As System.Windows.Forms.MainMenu
-    Private WithEvents menu_Open As System.Windows.Forms.MenuItem
-    Private WithEvents menu_Save As System.Windows.Forms.MenuItem
+    Friend WithEvents menu_Open As System.Windows.Forms.MenuItem
+    Friend WithEvents menu_Save As System.Windows.Forms.MenuItem
     Friend WithEvents menu_Updata As System.Windows.Forms.MenuItem
     Friend WithEvents menu_Unlock As System.Windows.Forms.MenuItem
-    Private WithEvents menu_Weapon As System.Windows.Forms.MenuItem
-    Private WithEvents menu_Engine As System.Windows.Forms.MenuItem
-    Private WithEvents menu_BBridge As System.Windows.Forms.MenuItem
-    Private WithEvents menu_ShipBoard As System.Windows.Forms.MenuItem
-    Private WithEvents menu_AssistSet As System.Windows.Forms.MenuItem
-    Private WithEvents menu_Exit As System.Windows.Forms.MenuItem
+    Friend WithEvents menu_Weapon As System.Windows.Forms.MenuItem
+    Friend WithEvents menu_Engine As System.Windows.Forms.MenuItem
+    Friend WithEvents menu_BBridge As System.Windows.Forms.MenuItem
+    Friend WithEvents menu_ShipBoard As System.Windows.Forms.MenuItem
+    Friend WithEvents menu_AssistSet As System.Windows.Forms.MenuItem
+    Friend WithEvents menu_Exit As System.Windows.Forms.MenuItem
     Private WithEvents OpenDialog As System.Windows.Forms.OpenFileDialog
     Friend WithEvents TabControl As System.Windows.Forms.TabControl
     Friend WithEvents tab_PlayerInfo As System.Windows.Forms.TabPage

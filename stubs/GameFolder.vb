@@ -5,7 +5,7 @@
 ' controls that show them.
 Imports System.IO
 
-Module GameFolder
+Public Module GameFolder
     ''' <summary>
     ''' Length of each ship class's level list, in the order of mod_Others.cmb_ShipLevelRead.
     ''' </summary>
