@@ -51,6 +51,14 @@ Module TestHelpers
     End Sub
 
     ''' <summary>
+    ''' Shows the form on a tab, as the user sees it before selecting in its lists.
+    ''' </summary>
+    Public Sub ShowTab(ByVal oTab As TabPage)
+        If Not Form.Visible Then Form.Show()
+        Form.TabControl.SelectedTab = oTab
+    End Sub
+
+    ''' <summary>
     ''' Runs 保存 on a tab.
     ''' </summary>
     Public Sub SaveTab(ByVal oTab As TabPage)
