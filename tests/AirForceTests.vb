@@ -37,6 +37,12 @@ Public Class AirForceTests
         f.menu_Updata.PerformClick()
         Pick(f.cmb_ShipForceLoad, 4)
         Assert.Equal("Air Squadron 09", f.vlst_ForceLoad.Items(31).SubItems(2).Text.Trim(ChrW(0)))
+        ' A squadron that does not exist empties the formation.
+        f.vlst_ForceList.Items(3).Selected = True
+        f.vlst_ForceList.Items(3).Focused = True
+        ClickButton("btn_ShipForceSave")
+        Assert.Equal(65535, ReadAt(sSave, 348 + 66 * 4 + 2 * 31, 2))
+        Assert.Equal("未　装　载", f.vlst_ForceLoad.Items(0).SubItems(1).Text)
     End Sub
 
     <Fact>
