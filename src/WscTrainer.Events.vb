@@ -25,8 +25,16 @@ Partial Public Class WscTrainer
 
     Private Sub menu_Open_Click(ByVal sender As Object, ByVal e As EventArgs) Handles menu_Open.Click
         If OpenDialog.ShowDialog() = DialogResult.OK Then
+            ' A refused or failed open keeps the save that was open before, so nothing is written
+            ' into the chosen file.
+            Dim sOpenName As String = FileName, bOpenState As Boolean = bFileState
             FileName = OpenDialog.FileName
+            bFileState = False
             FileJob(AddressOf OpenFile)
+            If bFileState = False Then
+                FileName = sOpenName
+                bFileState = bOpenState
+            End If
         End If
     End Sub
 
@@ -40,7 +48,7 @@ Partial Public Class WscTrainer
 
     ''' <summary>
     ''' Saves what the current tab shows. A tab that the open save left disabled shows nothing and
-    ''' saves nothing.
+    ''' saves nothing; so does a squadron or custom plane not picked since the save was opened.
     ''' </summary>
     Private Sub menu_Save_Click(ByVal sender As Object, ByVal e As EventArgs) Handles menu_Save.Click
         If bFileState = False OrElse TabControl.SelectedTab.Enabled = False Then Exit Sub
@@ -52,10 +60,10 @@ Partial Public Class WscTrainer
             Case "tab_SecondaryShip"
                 FileJob(AddressOf SecondaryShipSave)
             Case "tab_ForceFormation"
-                FileJob(Sub() ForceLevelSave(AirForceSelected))
+                If num_ForceLevel.Enabled Then FileJob(Sub() ForceLevelSave(AirForceSelected))
                 LoadFromSave(AddressOf ForceListLoad)
             Case "tab_DIYPlane"
-                FileJob(Sub() DIYPlaneSave(DiyPlaneSelected))
+                If GroupBox_DIYPlane.Enabled Then FileJob(Sub() DIYPlaneSave(DiyPlaneSelected))
                 LoadFromSave(AddressOf DIYPlaneLoad)
             Case "tab_WeaponList"
                 FileJob(AddressOf WeaponListSave)

@@ -125,8 +125,9 @@ Module mod_PrimaryShip
     End Sub
 
     ''' <summary>
-    ''' Writes the four flags and the selected device's count; with chk_AssistSetAll checked,
-    ''' num_AssistSetAll becomes the count of every checked device.
+    ''' Writes the four flags and the count of the device picked since the save was opened (the
+    ''' pick enables num_AssistSet); with chk_AssistSetAll checked, num_AssistSetAll becomes the
+    ''' count of every checked device.
     ''' </summary>
     Public Sub AssistSetSave()
         OpenStreamOutput(FileName)
@@ -135,7 +136,7 @@ Module mod_PrimaryShip
         FileOutput.Write(Convert.ToByte(WscTrainer.chk_AssistSet2.Checked))
         FileOutput.Write(Convert.ToByte(WscTrainer.chk_AssistSet3.Checked))
         FileOutput.Write(Convert.ToByte(WscTrainer.chk_AssistSet4.Checked))
-        If WscTrainer.chklst_AssistUser.SelectedIndex >= 0 Then
+        If WscTrainer.chklst_AssistUser.SelectedIndex >= 0 AndAlso WscTrainer.num_AssistSet.Enabled Then
             FileStream.Seek(AssistSeek + 4 + 2 * WscTrainer.chklst_AssistUser.SelectedIndex, SeekOrigin.Begin)
             FileOutput.Write(Convert.ToUInt16(WscTrainer.num_AssistSet.Value))
         End If

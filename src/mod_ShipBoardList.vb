@@ -7,7 +7,7 @@ Module mod_ShipBoardList
     ''' <summary>
     ''' SBClassIndex is the byte step between classes and SBLevelIndex the step between levels.
     ''' AllShipBoardSave also uses SBLevelIndex as the step between records, and ShipBoardNumber is
-    ''' the last record index it visits.
+    ''' the number of records it visits.
     ''' </summary>
     Public SBClassIndex, SBLevelIndex, ShipBoardNumber As Short
     ''' <summary>
@@ -222,7 +222,7 @@ Module mod_ShipBoardList
     End Sub
 
     ''' <summary>
-    ''' Sets one byte to 0 in each of records 0 to ShipBoardNumber, starting at file offset 0 and
+    ''' Sets one byte to 0 in each of the ShipBoardNumber records, starting at file offset 0 and
     ''' stepping SBLevelIndex. Nation bases and class steps are not used.
     ''' </summary>
     Public Sub AllShipBoardSave()
@@ -232,9 +232,8 @@ Module mod_ShipBoardList
         ShipBoardSeek = 0
         OpenStreamOutput(ShipBoardFileName)
 
-        ' The loop includes both ends, so ShipBoardNumber 3 writes 4 bytes, at 51,
-        ' 51+SBLevelIndex, 51+2·SBLevelIndex and 51+3·SBLevelIndex.
-        For j = 0 To ShipBoardNumber
+        ' ShipBoardNumber 3 writes 3 bytes, at 51, 51+SBLevelIndex and 51+2·SBLevelIndex.
+        For j = 0 To ShipBoardNumber - 1
             ' Offset 51 lies between the cubage field at 44 and the technic block at 52 in both
             ' editions' layouts.
             FileStream.Seek(ShipBoardSeek + 51, IO.SeekOrigin.Begin)

@@ -94,5 +94,6 @@ Public Class DataFileTests
         For i As Integer = 0 To 1023
             Assert.Equal(0, ReadAt(sFile, &H7E * i + 51, 1))
         Next
+        Assert.Equal(1024 * &H7E, New FileInfo(sFile).Length)
     End Sub
 End Class
