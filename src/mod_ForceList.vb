@@ -23,6 +23,7 @@ Module mod_ForceList
             For count = 0 To 65
                 FileStream.Seek(index + 32, IO.SeekOrigin.Begin)
                 isExist = FileInput.ReadBoolean
+                AirForceNames(count) = Nothing
                 If isExist = True Then
                     FileStream.Seek(index, IO.SeekOrigin.Begin)
                     ' ReadChars decodes 15 characters with the reader's encoding, so the number of

@@ -46,6 +46,25 @@ Public Class AirForceTests
     End Sub
 
     <Fact>
+    Public Sub SquadronMissingInTheNextSaveShowsEmptyAndClearsAFormation()
+        OpenSample(3)
+        Dim sFolder As String = Path.Combine(Path.GetTempPath(), "wsc-" & Guid.NewGuid().ToString("N"))
+        FileName = WscGame.GameFolder.WriteSample(sFolder, 3)
+        Dim abSave() As Byte = File.ReadAllBytes(FileName)
+        abSave(709875 + 46 * 5 + 32) = 0
+        File.WriteAllBytes(FileName, abSave)
+        OpenFile()
+        Dim f = Form
+        ShowTab(f.tab_ForceFormation)
+        Assert.Equal("无", f.vlst_ForceList.Items(5).SubItems(2).Text)
+        f.vlst_ForceList.Items(5).Selected = True
+        f.vlst_ForceList.Items(5).Focused = True
+        Pick(f.cmb_ShipForceLoad, 3)
+        ClickButton("btn_ShipForceSave")
+        Assert.Equal(65535, ReadAt(FileName, 348 + 66 * 3, 2))
+    End Sub
+
+    <Fact>
     Public Sub SquadronLevelSavesForTheSelectedSquadron()
         Dim sSave As String = OpenSample(3)
         Dim f = Form
