@@ -47,12 +47,10 @@ Public Class AirForceTests
 
     <Fact>
     Public Sub SquadronMissingInTheNextSaveShowsEmptyAndClearsAFormation()
-        OpenSample(3)
-        Dim sFolder As String = Path.Combine(Path.GetTempPath(), "wsc-" & Guid.NewGuid().ToString("N"))
-        FileName = WscGame.GameFolder.WriteSample(sFolder, 3)
-        Dim abSave() As Byte = File.ReadAllBytes(FileName)
+        Dim sSave As String = OpenSample(3)
+        Dim abSave() As Byte = File.ReadAllBytes(sSave)
         abSave(709875 + 46 * 5 + 32) = 0
-        File.WriteAllBytes(FileName, abSave)
+        File.WriteAllBytes(sSave, abSave)
         OpenFile()
         Dim f = Form
         ShowTab(f.tab_ForceFormation)
@@ -61,7 +59,7 @@ Public Class AirForceTests
         f.vlst_ForceList.Items(5).Focused = True
         Pick(f.cmb_ShipForceLoad, 3)
         ClickButton("btn_ShipForceSave")
-        Assert.Equal(65535, ReadAt(FileName, 348 + 66 * 3, 2))
+        Assert.Equal(65535, ReadAt(sSave, 348 + 66 * 3, 2))
     End Sub
 
     <Fact>
