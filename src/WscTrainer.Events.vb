@@ -1,13 +1,14 @@
 Partial Public Class WscTrainer
 
     ''' <summary>
-    ''' Runs the file work of a handler; an error is shown with ShowError instead of ending the
-    ''' program.
+    ''' Runs the file work of a handler; an error closes the shared stream, which the failing
+    ''' routine left open, and is shown with ShowError instead of ending the program.
     ''' </summary>
     Private Sub FileJob(ByVal job As Action)
         Try
             job()
         Catch
+            If FileStream IsNot Nothing Then CloseStream()
             ShowError()
         End Try
     End Sub

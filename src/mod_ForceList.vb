@@ -96,8 +96,8 @@ Module mod_ForceList
                 ffItem.SubItems.Add("第 " & i + 1 & " 编队")
                 FileStream.Seek(ffID2, IO.SeekOrigin.Begin)
                 ' The slot is re-read as a signed Int16 from ffID2, which starts at the record and
-                ' moves 2 bytes only after a filled slot; values 0 to 65 index the arrays filled
-                ' by ForceListLoad, which must run first.
+                ' moves 2 bytes after every slot; values 0 to 65 index the arrays filled by
+                ' ForceListLoad, which must run first.
                 AirForceFlagship = FileInput.ReadInt16
                 If AirForceFlagship = 65535 Then
                     ffItem.SubItems.Add("")
@@ -111,10 +111,10 @@ Module mod_ForceList
                     ffItem.SubItems.Add(AirForceNames(65))
                     ffItem.SubItems.Add(AirForceLevels(AirForceFlagship))
                 End If
-                ffID2 += 2
             Else
                 ffItem.SubItems.Add("未　装　载")
             End If
+            ffID2 += 2
             WscTrainer.vlst_ForceLoad.Items.AddRange(New ListViewItem() {ffItem})
         Next
     End Sub

@@ -52,9 +52,8 @@ Module mod_Others
                                                                     "巡洋舰VII", "巡洋舰VIII", "巡洋舰IX", "巡洋舰X", "双胴巡洋舰", "特殊巡洋舰", "大型巡洋舰", "大型特殊巡洋舰"})
                 End If
             Case 4
-                ' With index 4 the test for 2 fails, so the list with 没有此等级 at position 6 is
-                ' loaded.
-                If WscTrainer.cmb_ShipClass.SelectedIndex = 2 Then
+                ' With index 4 the test holds, so the twelve-entry list with 驱逐舰VII is loaded.
+                If WscTrainer.cmb_ShipClass.SelectedIndex = 4 Then
                     WscTrainer.cmb_ShipLevel.Items.AddRange(New Object() {"驱逐舰I", "驱逐舰II", "驱逐舰III", "驱逐舰IV", "驱逐舰V", "驱逐舰VI", _
                                                                           "驱逐舰VII", "小型驱逐舰", "双胴驱逐舰", "超小型驱逐舰", "アヒル驱逐舰", "特殊驱逐舰"})
                 Else

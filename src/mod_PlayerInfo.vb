@@ -245,8 +245,8 @@ Module mod_PlayerInfo
             '@BasicState...prvious
             'Difficulty
             FileStream.Seek(80, SeekOrigin.Begin)
-            ' This is the inverse of the load mapping: for example, index 2 writes 4. Nationality
-            ' is written next with no seek, so it lands at 82 after these two bytes.
+            ' This is the inverse of the load mapping: for example, index 2 writes 4. With no
+            ' selection nothing is written here, and nationality still goes to 82.
             Select Case WscTrainer.cmb_Difficulty.SelectedIndex
                 Case 0
                     FileOutput.Write(Convert.ToUInt16(1))
@@ -258,6 +258,7 @@ Module mod_PlayerInfo
                     FileOutput.Write(Convert.ToUInt16(8))
             End Select
             'Nationality
+            FileStream.Seek(82, SeekOrigin.Begin)
             FileOutput.Write(Convert.ToUInt16(WscTrainer.cmb_Nationality.SelectedIndex))
             'Exploit
             FileStream.Seek(86, SeekOrigin.Begin)
@@ -319,6 +320,7 @@ Module mod_PlayerInfo
                     FileOutput.Write(Convert.ToUInt16(8))
             End Select
             'Nationality
+            FileStream.Seek(82, SeekOrigin.Begin)
             FileOutput.Write(Convert.ToUInt16(WscTrainer.cmb_Nationality.SelectedIndex))
             'Exploit
             FileStream.Seek(86, SeekOrigin.Begin)

@@ -43,6 +43,13 @@ Public Class AirForceTests
         ClickButton("btn_ShipForceSave")
         Assert.Equal(65535, ReadAt(sSave, 348 + 66 * 4 + 2 * 31, 2))
         Assert.Equal("未　装　载", f.vlst_ForceLoad.Items(0).SubItems(1).Text)
+        ' A filled slot after an empty one shows its own squadron.
+        Dim abSave() As Byte = File.ReadAllBytes(sSave)
+        abSave(348 + 66 * 4 + 2) = 9
+        abSave(348 + 66 * 4 + 3) = 0
+        File.WriteAllBytes(sSave, abSave)
+        Pick(f.cmb_ShipForceLoad, 4)
+        Assert.Equal("Air Squadron 09", f.vlst_ForceLoad.Items(1).SubItems(2).Text.Trim(ChrW(0)))
     End Sub
 
     <Fact>

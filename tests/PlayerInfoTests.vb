@@ -18,6 +18,12 @@ Public Class PlayerInfoTests
         Assert.Equal(777D, f.num_Exploit.Value)
         Assert.Equal(9999D, f.num_V9.Value)
         Assert.Equal("二代关卡134", f.cmb_CurrentlyGate.Text)
+        ' A difficulty with no selection keeps its bytes, and nationality still goes to 82.
+        f.cmb_Difficulty.SelectedIndex = -1
+        f.cmb_Nationality.SelectedIndex = 3
+        SaveTab(f.tab_PlayerInfo)
+        Assert.Equal(1, ReadAt(sSave, 80, 2))
+        Assert.Equal(3, ReadAt(sSave, 82, 2))
     End Sub
 
     <Fact>
