@@ -1,5 +1,3 @@
-Imports System.Runtime.InteropServices
-
 Partial Public Class WscTrainer
     Inherits System.Windows.Forms.Form
 
