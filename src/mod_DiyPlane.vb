@@ -91,16 +91,16 @@ Module mod_DiyPlane
             FileStream.Seek(DIYPlaneSeek + &H4C, IO.SeekOrigin.Begin)
             ' Price is four bytes at +&H4C, followed directly by the two-byte voyage value at
             ' +&H50.
-            DiyPlaneData(i).nPrice = CInt(FileInput.ReadUInt32.ToString)
-            DiyPlaneData(i).nVoyage = CInt(FileInput.ReadUInt16.ToString)
+            DiyPlaneData(i).nPrice = CInt(FileInput.ReadUInt32)
+            DiyPlaneData(i).nVoyage = FileInput.ReadUInt16
 
             FileStream.Seek(DIYPlaneSeek + &H54, IO.SeekOrigin.Begin)
-            DiyPlaneData(i).nEndure = CInt(FileInput.ReadUInt16.ToString)
-            DiyPlaneData(i).nManeuver = CInt(FileInput.ReadUInt16.ToString)
-            DiyPlaneData(i).nWeight = CInt(FileInput.ReadUInt16.ToString)
+            DiyPlaneData(i).nEndure = FileInput.ReadUInt16
+            DiyPlaneData(i).nManeuver = FileInput.ReadUInt16
+            DiyPlaneData(i).nWeight = FileInput.ReadUInt16
 
             FileStream.Seek(DIYPlaneSeek + &H5E, IO.SeekOrigin.Begin)
-            DiyPlaneData(i).nSpeed = CInt(FileInput.ReadUInt16.ToString)
+            DiyPlaneData(i).nSpeed = FileInput.ReadUInt16
 
             FileStream.Seek(DIYPlaneSeek + &H62, IO.SeekOrigin.Begin)
             ' The two water values are read as signed, unlike the fields above, and DIYPlaneSave

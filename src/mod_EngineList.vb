@@ -38,17 +38,17 @@ Module mod_EngineList
         ' Price is a UInt32 at +36, followed by weight, power and turn as UInt16 at +40, +42 and
         ' +44. Five technic values then run from +48 to +57.
         FileStream.Seek(EngineSeek + 36, IO.SeekOrigin.Begin)
-        WscTrainer.num_EPrice.Value = CUInt(FileInput.ReadUInt32)
-        WscTrainer.num_EWeight.Value = CUShort(FileInput.ReadUInt16)
-        WscTrainer.num_EPower.Value = CUShort(FileInput.ReadUInt16)
-        WscTrainer.num_ETurn.Value = CUShort(FileInput.ReadUInt16)
+        WscTrainer.num_EPrice.Value = FileInput.ReadUInt32
+        WscTrainer.num_EWeight.Value = FileInput.ReadUInt16
+        WscTrainer.num_EPower.Value = FileInput.ReadUInt16
+        WscTrainer.num_ETurn.Value = FileInput.ReadUInt16
 
         FileStream.Seek(EngineSeek + 48, IO.SeekOrigin.Begin)
-        WscTrainer.num_ETechnic1.Value = CUShort(FileInput.ReadUInt16)
-        WscTrainer.num_ETechnic2.Value = CUShort(FileInput.ReadUInt16)
-        WscTrainer.num_ETechnic3.Value = CUShort(FileInput.ReadUInt16)
-        WscTrainer.num_ETechnic4.Value = CUShort(FileInput.ReadUInt16)
-        WscTrainer.num_ETechnic5.Value = CUShort(FileInput.ReadUInt16)
+        WscTrainer.num_ETechnic1.Value = FileInput.ReadUInt16
+        WscTrainer.num_ETechnic2.Value = FileInput.ReadUInt16
+        WscTrainer.num_ETechnic3.Value = FileInput.ReadUInt16
+        WscTrainer.num_ETechnic4.Value = FileInput.ReadUInt16
+        WscTrainer.num_ETechnic5.Value = FileInput.ReadUInt16
 
         CloseStreamInput()
     End Sub

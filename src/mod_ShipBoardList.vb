@@ -71,70 +71,70 @@ Module mod_ShipBoardList
 
         FileStream.Seek(ShipBoardSeekJ + SBSeekIndex(0), IO.SeekOrigin.Begin)
         ' Weight follows price directly in the file, so it is read without a new seek.
-        WscTrainer.num_SBJPrice.Value = Convert.ToDecimal(FileInput.ReadUInt32)
-        WscTrainer.num_SBJWeight.Value = Convert.ToDecimal(FileInput.ReadUInt16)
+        WscTrainer.num_SBJPrice.Value = FileInput.ReadUInt32
+        WscTrainer.num_SBJWeight.Value = FileInput.ReadUInt16
         FileStream.Seek(ShipBoardSeekJ + SBSeekIndex(1), IO.SeekOrigin.Begin)
-        WscTrainer.num_SBJCubage.Value = Convert.ToDecimal(FileInput.ReadUInt16)
+        WscTrainer.num_SBJCubage.Value = FileInput.ReadUInt16
         FileStream.Seek(ShipBoardSeekJ + SBSeekIndex(2), IO.SeekOrigin.Begin)
         ' The five technic values are adjacent UInt16s, so one seek covers all of them.
-        WscTrainer.num_SBJTechnic1.Value = Convert.ToDecimal(FileInput.ReadUInt16)
-        WscTrainer.num_SBJTechnic2.Value = Convert.ToDecimal(FileInput.ReadUInt16)
-        WscTrainer.num_SBJTechnic3.Value = Convert.ToDecimal(FileInput.ReadUInt16)
-        WscTrainer.num_SBJTechnic4.Value = Convert.ToDecimal(FileInput.ReadUInt16)
-        WscTrainer.num_SBJTechnic5.Value = Convert.ToDecimal(FileInput.ReadUInt16)
+        WscTrainer.num_SBJTechnic1.Value = FileInput.ReadUInt16
+        WscTrainer.num_SBJTechnic2.Value = FileInput.ReadUInt16
+        WscTrainer.num_SBJTechnic3.Value = FileInput.ReadUInt16
+        WscTrainer.num_SBJTechnic4.Value = FileInput.ReadUInt16
+        WscTrainer.num_SBJTechnic5.Value = FileInput.ReadUInt16
         FileStream.Seek(ShipBoardSeekJ + SBSeekIndex(3), IO.SeekOrigin.Begin)
-        WscTrainer.num_SBJEndure.Value = Convert.ToDecimal(FileInput.ReadUInt16)
+        WscTrainer.num_SBJEndure.Value = FileInput.ReadUInt16
         FileStream.Seek(ShipBoardSeekJ + SBSeekIndex(4), IO.SeekOrigin.Begin)
-        WscTrainer.num_SBJFormation.Value = Convert.ToDecimal(FileInput.ReadUInt16)
+        WscTrainer.num_SBJFormation.Value = FileInput.ReadUInt16
 
         ' Nations A, E and G repeat the J layout from their own base offsets.
         FileStream.Seek(ShipBoardSeekA + SBSeekIndex(0), IO.SeekOrigin.Begin)
-        WscTrainer.num_SBAPrice.Value = Convert.ToDecimal(FileInput.ReadUInt32)
-        WscTrainer.num_SBAWeight.Value = Convert.ToDecimal(FileInput.ReadUInt16)
+        WscTrainer.num_SBAPrice.Value = FileInput.ReadUInt32
+        WscTrainer.num_SBAWeight.Value = FileInput.ReadUInt16
         FileStream.Seek(ShipBoardSeekA + SBSeekIndex(1), IO.SeekOrigin.Begin)
-        WscTrainer.num_SBACubage.Value = Convert.ToDecimal(FileInput.ReadUInt16)
+        WscTrainer.num_SBACubage.Value = FileInput.ReadUInt16
         FileStream.Seek(ShipBoardSeekA + SBSeekIndex(2), IO.SeekOrigin.Begin)
-        WscTrainer.num_SBATechnic1.Value = Convert.ToDecimal(FileInput.ReadUInt16)
-        WscTrainer.num_SBATechnic2.Value = Convert.ToDecimal(FileInput.ReadUInt16)
-        WscTrainer.num_SBATechnic3.Value = Convert.ToDecimal(FileInput.ReadUInt16)
-        WscTrainer.num_SBATechnic4.Value = Convert.ToDecimal(FileInput.ReadUInt16)
-        WscTrainer.num_SBATechnic5.Value = Convert.ToDecimal(FileInput.ReadUInt16)
+        WscTrainer.num_SBATechnic1.Value = FileInput.ReadUInt16
+        WscTrainer.num_SBATechnic2.Value = FileInput.ReadUInt16
+        WscTrainer.num_SBATechnic3.Value = FileInput.ReadUInt16
+        WscTrainer.num_SBATechnic4.Value = FileInput.ReadUInt16
+        WscTrainer.num_SBATechnic5.Value = FileInput.ReadUInt16
         FileStream.Seek(ShipBoardSeekA + SBSeekIndex(3), IO.SeekOrigin.Begin)
-        WscTrainer.num_SBAEndure.Value = Convert.ToDecimal(FileInput.ReadUInt16)
+        WscTrainer.num_SBAEndure.Value = FileInput.ReadUInt16
         FileStream.Seek(ShipBoardSeekA + SBSeekIndex(4), IO.SeekOrigin.Begin)
-        WscTrainer.num_SBAFormation.Value = Convert.ToDecimal(FileInput.ReadUInt16)
+        WscTrainer.num_SBAFormation.Value = FileInput.ReadUInt16
 
         FileStream.Seek(ShipBoardSeekE + SBSeekIndex(0), IO.SeekOrigin.Begin)
-        WscTrainer.num_SBEPrice.Value = Convert.ToDecimal(FileInput.ReadUInt32)
-        WscTrainer.num_SBEWeight.Value = Convert.ToDecimal(FileInput.ReadUInt16)
+        WscTrainer.num_SBEPrice.Value = FileInput.ReadUInt32
+        WscTrainer.num_SBEWeight.Value = FileInput.ReadUInt16
         FileStream.Seek(ShipBoardSeekE + SBSeekIndex(1), IO.SeekOrigin.Begin)
-        WscTrainer.num_SBECubage.Value = Convert.ToDecimal(FileInput.ReadUInt16)
+        WscTrainer.num_SBECubage.Value = FileInput.ReadUInt16
         FileStream.Seek(ShipBoardSeekE + SBSeekIndex(2), IO.SeekOrigin.Begin)
-        WscTrainer.num_SBETechnic1.Value = Convert.ToDecimal(FileInput.ReadUInt16)
-        WscTrainer.num_SBETechnic2.Value = Convert.ToDecimal(FileInput.ReadUInt16)
-        WscTrainer.num_SBETechnic3.Value = Convert.ToDecimal(FileInput.ReadUInt16)
-        WscTrainer.num_SBETechnic4.Value = Convert.ToDecimal(FileInput.ReadUInt16)
-        WscTrainer.num_SBETechnic5.Value = Convert.ToDecimal(FileInput.ReadUInt16)
+        WscTrainer.num_SBETechnic1.Value = FileInput.ReadUInt16
+        WscTrainer.num_SBETechnic2.Value = FileInput.ReadUInt16
+        WscTrainer.num_SBETechnic3.Value = FileInput.ReadUInt16
+        WscTrainer.num_SBETechnic4.Value = FileInput.ReadUInt16
+        WscTrainer.num_SBETechnic5.Value = FileInput.ReadUInt16
         FileStream.Seek(ShipBoardSeekE + SBSeekIndex(3), IO.SeekOrigin.Begin)
-        WscTrainer.num_SBEEndure.Value = Convert.ToDecimal(FileInput.ReadUInt16)
+        WscTrainer.num_SBEEndure.Value = FileInput.ReadUInt16
         FileStream.Seek(ShipBoardSeekE + SBSeekIndex(4), IO.SeekOrigin.Begin)
-        WscTrainer.num_SBEFormation.Value = Convert.ToDecimal(FileInput.ReadUInt16)
+        WscTrainer.num_SBEFormation.Value = FileInput.ReadUInt16
 
         FileStream.Seek(ShipBoardSeekG + SBSeekIndex(0), IO.SeekOrigin.Begin)
-        WscTrainer.num_SBGPrice.Value = Convert.ToDecimal(FileInput.ReadUInt32)
-        WscTrainer.num_SBGWeight.Value = Convert.ToDecimal(FileInput.ReadUInt16)
+        WscTrainer.num_SBGPrice.Value = FileInput.ReadUInt32
+        WscTrainer.num_SBGWeight.Value = FileInput.ReadUInt16
         FileStream.Seek(ShipBoardSeekG + SBSeekIndex(1), IO.SeekOrigin.Begin)
-        WscTrainer.num_SBGCubage.Value = Convert.ToDecimal(FileInput.ReadUInt16)
+        WscTrainer.num_SBGCubage.Value = FileInput.ReadUInt16
         FileStream.Seek(ShipBoardSeekG + SBSeekIndex(2), IO.SeekOrigin.Begin)
-        WscTrainer.num_SBGTechnic1.Value = Convert.ToDecimal(FileInput.ReadUInt16)
-        WscTrainer.num_SBGTechnic2.Value = Convert.ToDecimal(FileInput.ReadUInt16)
-        WscTrainer.num_SBGTechnic3.Value = Convert.ToDecimal(FileInput.ReadUInt16)
-        WscTrainer.num_SBGTechnic4.Value = Convert.ToDecimal(FileInput.ReadUInt16)
-        WscTrainer.num_SBGTechnic5.Value = Convert.ToDecimal(FileInput.ReadUInt16)
+        WscTrainer.num_SBGTechnic1.Value = FileInput.ReadUInt16
+        WscTrainer.num_SBGTechnic2.Value = FileInput.ReadUInt16
+        WscTrainer.num_SBGTechnic3.Value = FileInput.ReadUInt16
+        WscTrainer.num_SBGTechnic4.Value = FileInput.ReadUInt16
+        WscTrainer.num_SBGTechnic5.Value = FileInput.ReadUInt16
         FileStream.Seek(ShipBoardSeekG + SBSeekIndex(3), IO.SeekOrigin.Begin)
-        WscTrainer.num_SBGEndure.Value = Convert.ToDecimal(FileInput.ReadUInt16)
+        WscTrainer.num_SBGEndure.Value = FileInput.ReadUInt16
         FileStream.Seek(ShipBoardSeekG + SBSeekIndex(4), IO.SeekOrigin.Begin)
-        WscTrainer.num_SBGFormation.Value = Convert.ToDecimal(FileInput.ReadUInt16)
+        WscTrainer.num_SBGFormation.Value = FileInput.ReadUInt16
 
         CloseStreamInput()
 
