@@ -41,7 +41,7 @@ Module mod_DiyPlane
     ''' record touched.
     ''' </summary>
     Private DIYPlaneSeek As Integer
-    Private DIYPlaneList As ListViewItem
+    Private DIYPlaneItem As ListViewItem
     ''' <summary>
     ''' Reads through the shared FileInput without opening a stream, so the save must already be
     ''' open for input, as OpenFile arranges before calling it.
@@ -65,10 +65,10 @@ Module mod_DiyPlane
             End If
 
             FileStream.Seek(DIYPlaneSeek, IO.SeekOrigin.Begin)
-            Dim Class0 As Byte = FileInput.ReadByte
+            Dim PlaneClass As Byte = FileInput.ReadByte
             If sPlaneName > "0" Then
                 ' Only these six codes have labels; any other code gives an empty class.
-                Select Case Class0
+                Select Case PlaneClass
                     Case 0
                         DiyPlaneData(i).asPlaneClass = "战斗机"
                     Case 1
@@ -124,10 +124,10 @@ Module mod_DiyPlane
         ' The list is filled only after all records are read, one row per slot with its number,
         ' name and class.
         For i As Short = 0 To &H1F
-            DIYPlaneList = New ListViewItem(CStr(i))
-            DIYPlaneList.SubItems.Add(DiyPlaneData(i).asPlaneNames)
-            DIYPlaneList.SubItems.Add(DiyPlaneData(i).asPlaneClass)
-            WscTrainer.vlst_DIYPlane.Items.AddRange(New ListViewItem() {DIYPlaneList})
+            DIYPlaneItem = New ListViewItem(CStr(i))
+            DIYPlaneItem.SubItems.Add(DiyPlaneData(i).asPlaneNames)
+            DIYPlaneItem.SubItems.Add(DiyPlaneData(i).asPlaneClass)
+            WscTrainer.vlst_DIYPlane.Items.AddRange(New ListViewItem() {DIYPlaneItem})
         Next
     End Sub
 

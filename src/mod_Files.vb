@@ -38,8 +38,8 @@ Module mod_Files
 
         ' The first 11 characters must equal the signature; otherwise the stream is closed and
         ' nothing is loaded.
-        Dim SokiVer As String = New String(FileInput.ReadChars(&HB))
-        If SokiVer <> "KINTA : Ver" Then
+        Dim Signature As String = New String(FileInput.ReadChars(&HB))
+        If Signature <> "KINTA : Ver" Then
             MsgBox("存档是空的，或者该文档不在修改范围内。", MsgBoxStyle.Information, "注意")
             bFileState = False
             CloseStreamInput()

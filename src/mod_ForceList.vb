@@ -76,45 +76,45 @@ Module mod_ForceList
     Public Sub ForceFormationLoad(ByVal ffID As Integer)
         Dim i As Byte
         Dim ffItem As ListViewItem
-        Dim ffID2 As Integer
-        Dim fc(31) As Integer
-        Dim AirForceFlagship As Int16
+        Dim SlotSeek As Integer
+        Dim Slots(31) As Integer
+        Dim SquadronID As Int16
         ' Formation records are 66 bytes apart from offset 348; the first 64 bytes hold 32 UInt16
         ' slots, so ffID 1 reads bytes 414 to 477. The offset is kept for ForceFormationSave,
         ' which must run after this.
         ForceFormationSeek = 348 + 66 * ffID
-        ffID2 = ForceFormationSeek
+        SlotSeek = ForceFormationSeek
         WscTrainer.vlst_ForceLoad.Items.Clear()
         FileStream.Seek(ForceFormationSeek, IO.SeekOrigin.Begin)
         For i = 0 To 31
-            fc(i) = FileInput.ReadUInt16
+            Slots(i) = FileInput.ReadUInt16
         Next
         For i = 0 To 31
             ffItem = New ListViewItem(i)
             ' 65535 marks an empty slot; the save routine writes the same value to clear slots.
-            If fc(i) <> 65535 Then
+            If Slots(i) <> 65535 Then
                 ffItem.SubItems.Add("第 " & i + 1 & " 编队")
-                FileStream.Seek(ffID2, IO.SeekOrigin.Begin)
-                ' The slot is re-read as a signed Int16 from ffID2, which starts at the record and
+                FileStream.Seek(SlotSeek, IO.SeekOrigin.Begin)
+                ' The slot is re-read as a signed Int16 from SlotSeek, which starts at the record and
                 ' moves 2 bytes after every slot; values 0 to 65 index the arrays filled by
                 ' ForceListLoad, which must run first.
-                AirForceFlagship = FileInput.ReadInt16
-                If AirForceFlagship = 65535 Then
+                SquadronID = FileInput.ReadInt16
+                If SquadronID = 65535 Then
                     ffItem.SubItems.Add("")
-                ElseIf AirForceFlagship >= 0 And AirForceFlagship <= 63 Then
-                    ffItem.SubItems.Add(AirForceNames(AirForceFlagship))
-                    ffItem.SubItems.Add(AirForceLevels(AirForceFlagship))
-                ElseIf AirForceFlagship = 64 Then
+                ElseIf SquadronID >= 0 And SquadronID <= 63 Then
+                    ffItem.SubItems.Add(AirForceNames(SquadronID))
+                    ffItem.SubItems.Add(AirForceLevels(SquadronID))
+                ElseIf SquadronID = 64 Then
                     ffItem.SubItems.Add(AirForceNames(64))
-                    ffItem.SubItems.Add(AirForceLevels(AirForceFlagship))
-                ElseIf AirForceFlagship = 65 Then
+                    ffItem.SubItems.Add(AirForceLevels(SquadronID))
+                ElseIf SquadronID = 65 Then
                     ffItem.SubItems.Add(AirForceNames(65))
-                    ffItem.SubItems.Add(AirForceLevels(AirForceFlagship))
+                    ffItem.SubItems.Add(AirForceLevels(SquadronID))
                 End If
             Else
                 ffItem.SubItems.Add("未　装　载")
             End If
-            ffID2 += 2
+            SlotSeek += 2
             WscTrainer.vlst_ForceLoad.Items.AddRange(New ListViewItem() {ffItem})
         Next
     End Sub

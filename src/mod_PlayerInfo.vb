@@ -41,7 +41,7 @@ Module mod_PlayerInfo
             'wsc2
             Dim I As Byte
             Dim Gate As Byte
-            Dim lsiv_1 As ListViewItem
+            Dim GateItem As ListViewItem
 
             ' Clearing first stops a reload from appending a second set of 134 rows.
             WscTrainer.lstv_GateState.Items.Clear()
@@ -94,18 +94,18 @@ Module mod_PlayerInfo
             For I = 0 To 133
                 Gate = FileInput.ReadByte
                 If Gate = 1 Then
-                    lsiv_1 = New ListViewItem(I)
-                    lsiv_1.SubItems.Add(WscTrainer.cmb_CurrentlyGate.Items(I))
-                    lsiv_1.SubItems.Add("")
-                    lsiv_1.SubItems.Add("○")
+                    GateItem = New ListViewItem(I)
+                    GateItem.SubItems.Add(WscTrainer.cmb_CurrentlyGate.Items(I))
+                    GateItem.SubItems.Add("")
+                    GateItem.SubItems.Add("○")
                 Else
-                    lsiv_1 = New ListViewItem(I)
-                    lsiv_1.SubItems.Add(WscTrainer.cmb_CurrentlyGate.Items(I))
-                    lsiv_1.SubItems.Add("X")
-                    lsiv_1.SubItems.Add("")
+                    GateItem = New ListViewItem(I)
+                    GateItem.SubItems.Add(WscTrainer.cmb_CurrentlyGate.Items(I))
+                    GateItem.SubItems.Add("X")
+                    GateItem.SubItems.Add("")
                 End If
                 ' Rows are appended in loop order, so row n always describes stage n.
-                WscTrainer.lstv_GateState.Items.AddRange(New ListViewItem() {lsiv_1})
+                WscTrainer.lstv_GateState.Items.AddRange(New ListViewItem() {GateItem})
             Next
             '@TechnicState
             FileStream.Seek(17382, SeekOrigin.Begin)
@@ -142,7 +142,7 @@ Module mod_PlayerInfo
             'wsc3
             Dim I As Byte
             Dim Gate As Byte
-            Dim lsiv_1 As ListViewItem
+            Dim GateItem As ListViewItem
 
             WscTrainer.lstv_GateState.Items.Clear()
             'PlayerName
@@ -181,17 +181,17 @@ Module mod_PlayerInfo
             For I = 0 To 133
                 Gate = FileInput.ReadByte
                 If Gate = 1 Then
-                    lsiv_1 = New ListViewItem(I)
-                    lsiv_1.SubItems.Add(WscTrainer.cmb_CurrentlyGate.Items(I))
-                    lsiv_1.SubItems.Add("")
-                    lsiv_1.SubItems.Add("○")
+                    GateItem = New ListViewItem(I)
+                    GateItem.SubItems.Add(WscTrainer.cmb_CurrentlyGate.Items(I))
+                    GateItem.SubItems.Add("")
+                    GateItem.SubItems.Add("○")
                 Else
-                    lsiv_1 = New ListViewItem(I)
-                    lsiv_1.SubItems.Add(WscTrainer.cmb_CurrentlyGate.Items(I))
-                    lsiv_1.SubItems.Add("X")
-                    lsiv_1.SubItems.Add("")
+                    GateItem = New ListViewItem(I)
+                    GateItem.SubItems.Add(WscTrainer.cmb_CurrentlyGate.Items(I))
+                    GateItem.SubItems.Add("X")
+                    GateItem.SubItems.Add("")
                 End If
-                WscTrainer.lstv_GateState.Items.AddRange(New ListViewItem() {lsiv_1})
+                WscTrainer.lstv_GateState.Items.AddRange(New ListViewItem() {GateItem})
             Next
             '@TechnicState
             FileStream.Seek(1142, SeekOrigin.Begin)

@@ -37,11 +37,11 @@ Module mod_SecondaryShip
         ' The table always has 255 UInt16 slots. A value above SecondaryShipNumber, such as the
         ' 65535 filler written by SecondaryShipSave, is skipped.
         For intCount = 0 To 254
-            Dim FileInput1 As Integer = FileInput.ReadUInt16
-            If FileInput1 <= SecondaryShipNumber Then
+            Dim ShipIndex As Integer = FileInput.ReadUInt16
+            If ShipIndex <= SecondaryShipNumber Then
                 ' The stored number is a position in lst_List. Selecting it there turns the number
                 ' into the display item that is copied into lst_User.
-                WscTrainer.lst_List.SelectedIndex = FileInput1
+                WscTrainer.lst_List.SelectedIndex = ShipIndex
                 WscTrainer.lst_User.Items.Insert(intCount, WscTrainer.lst_List.SelectedItem)
             End If
         Next intCount
