@@ -6,32 +6,17 @@ Partial Public Class WscTrainer
 #Region "Windows 窗体设计器生成的代码 "
 
 
-    ''' <summary>
-    ''' These NumericUpDown fields are declared WithEvents so that methods of this partial class can
-    ''' subscribe to their events through Handles clauses. Friend access lets other code in the same
-    ''' assembly read or set their Value. The Private labels declared alongside can only be reached
-    ''' from inside the form class.
-    ''' </summary>
     Friend WithEvents num_PSWaterDown As System.Windows.Forms.NumericUpDown
     Private WithEvents lbl_WaterDown As System.Windows.Forms.Label
     Friend WithEvents num_PSWaterUp As System.Windows.Forms.NumericUpDown
     Private WithEvents lbl_WaterUp As System.Windows.Forms.Label
     Friend WithEvents num_PSLead As System.Windows.Forms.NumericUpDown
     Private WithEvents lbl_Lead As System.Windows.Forms.Label
-    ''' <summary>
-    ''' NumericUpDown clamps Value between its Minimum and Maximum, so any code that copies these
-    ''' editors into ship figures receives a Decimal that is already within range and needs no extra
-    ''' bounds check.
-    ''' </summary>
     Friend WithEvents num_SideRecovery As System.Windows.Forms.NumericUpDown
     Friend WithEvents num_TakeOffTime As System.Windows.Forms.NumericUpDown
     Friend WithEvents num_ShipDock As System.Windows.Forms.NumericUpDown
     Friend WithEvents num_PWUShipSpeed As System.Windows.Forms.NumericUpDown
     Friend WithEvents num_DeckRecovery As System.Windows.Forms.NumericUpDown
-    ''' <summary>
-    ''' Unlike most captions here, these two labels are Friend, so their Text can be rewritten from
-    ''' elsewhere in the assembly and not only from the form's own methods.
-    ''' </summary>
     Friend WithEvents lbl_PSWeight As System.Windows.Forms.Label
     Friend WithEvents lbl_PSTWeight As System.Windows.Forms.Label
     Private WithEvents lbl_ShipDock As System.Windows.Forms.Label
@@ -44,54 +29,30 @@ Partial Public Class WscTrainer
     Friend WithEvents lbl_PSEngine As System.Windows.Forms.Label
     Private WithEvents lbl_ShipEndure As System.Windows.Forms.Label
     Private WithEvents lbl_PWUSailTime As System.Windows.Forms.Label
-    ''' <summary>
-    ''' All four list boxes are Friend and WithEvents. Code that reads SelectedItem or SelectedIndex
-    ''' must allow for no selection, where ListBox returns Nothing and -1.
-    ''' </summary>
     Friend WithEvents lst_List As System.Windows.Forms.ListBox
     Friend WithEvents lst_ListW2 As System.Windows.Forms.ListBox
     Private WithEvents lbl_Tip5 As System.Windows.Forms.Label
     Private WithEvents lbl_List As System.Windows.Forms.Label
     Private WithEvents lbl_User As System.Windows.Forms.Label
-    ''' <summary>
-    ''' A Handles clause refers to the field by name, so renaming any of these buttons means
-    ''' renaming it in every Handles clause that references it.
-    ''' </summary>
     Private WithEvents btn_Clear As System.Windows.Forms.Button
     Private WithEvents btn_Remove As System.Windows.Forms.Button
     Private WithEvents btn_Add As System.Windows.Forms.Button
     Friend WithEvents lst_User As System.Windows.Forms.ListBox
     Friend WithEvents lst_ListW3 As System.Windows.Forms.ListBox
     Private WithEvents lbl_TipD02 As System.Windows.Forms.Label
-    ''' <summary>
-    ''' Like the other buttons, this one is Private. Only members of this form class can raise its
-    ''' actions from code, for example through PerformClick.
-    ''' </summary>
     Private WithEvents btn_ShipForceSave As System.Windows.Forms.Button
     Private WithEvents lbl_ShipForceLoad As System.Windows.Forms.Label
     Private WithEvents lbl_ShipLoad As System.Windows.Forms.Label
     Private WithEvents lbl_ForceList As System.Windows.Forms.Label
-    ''' <summary>
-    ''' A ColumnHeader defines a column only once it is added to a ListView's Columns collection,
-    ''' and the order in which headers are added sets the order of the columns.
-    ''' </summary>
     Private WithEvents ColumnHeader1 As System.Windows.Forms.ColumnHeader
     Private WithEvents ColumnHeader2 As System.Windows.Forms.ColumnHeader
     Private WithEvents ColumnHeader3 As System.Windows.Forms.ColumnHeader
     Private WithEvents ColumnHeader4 As System.Windows.Forms.ColumnHeader
     Private WithEvents lbl_AirForceLevel As System.Windows.Forms.Label
-    ''' <summary>
-    ''' These four headers are separate objects from ColumnHeader1 to ColumnHeader4. Changing the
-    ''' text or width of one set leaves the other set's columns unchanged.
-    ''' </summary>
     Private WithEvents col_Top As System.Windows.Forms.ColumnHeader
     Private WithEvents col_AirForceID As System.Windows.Forms.ColumnHeader
     Private WithEvents col_AirForceName As System.Windows.Forms.ColumnHeader
     Private WithEvents col_AirForceLevel As System.Windows.Forms.ColumnHeader
-    ''' <summary>
-    ''' This run of Private labels is reachable only inside the form class, so code that fills in
-    ''' their Text must be a member of this partial class.
-    ''' </summary>
     Private WithEvents lbl_DPEngine As System.Windows.Forms.Label
     Private WithEvents lbl_DPRecovery As System.Windows.Forms.Label
     Private WithEvents lbl_DPAssist3 As System.Windows.Forms.Label
@@ -110,10 +71,6 @@ Partial Public Class WscTrainer
     Private WithEvents col_PlaneID As System.Windows.Forms.ColumnHeader
     Private WithEvents col_PlaneName As System.Windows.Forms.ColumnHeader
     Private WithEvents col_PlaneClass As System.Windows.Forms.ColumnHeader
-    ''' <summary>
-    ''' A GroupBox parents the controls placed in its Controls collection, so hiding, disabling or
-    ''' moving the box applies to all the labels inside it at once.
-    ''' </summary>
     Private WithEvents GroupBox_WP3 As System.Windows.Forms.GroupBox
     Private WithEvents GroupBox_WP2 As System.Windows.Forms.GroupBox
     Private WithEvents lbl_WPTechnic1 As System.Windows.Forms.Label
@@ -130,9 +87,6 @@ Partial Public Class WscTrainer
     Private WithEvents lbl_WPWeight As System.Windows.Forms.Label
     Private WithEvents lbl_WPPrice As System.Windows.Forms.Label
     Private WithEvents lbl_WeaponList As System.Windows.Forms.Label
-    ''' <summary>
-    ''' Like the earlier GroupBox, this box shows, hides and moves its technic labels together.
-    ''' </summary>
     Private WithEvents GroupBox_E3 As System.Windows.Forms.GroupBox
     Private WithEvents lbl_ETechnic5 As System.Windows.Forms.Label
     Private WithEvents lbl_ETechnic4 As System.Windows.Forms.Label
